@@ -13,6 +13,15 @@ Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Attached in New to both the title bar panel and its label. Keeps the offset from the cursor
+    ''' to the form's top-left, so the window does not jump when the drag starts.
+    ''' </summary>
+    Private Sub pnltitlebar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' lblappname sits at x=3 inside pnltitlebar, which sits at the form's top-left.
+        mouse_cursor = New Point(-e.X - sender.Left, -e.Y - sender.Top)
+    End Sub
+
+    ''' <summary>
     ''' Runs for both the title bar panel and the label on top of it, so a drag works from either
     ''' one.
     ''' </summary>
