@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' One test a job of the clock window, each through Form1 as the program builds it.
 ''' </summary>
