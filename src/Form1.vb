@@ -93,116 +93,116 @@ Public Class Form1
         ' This shows local time when nothing matches. If nothing is selected, lbllocation is empty
         ' and lblcity and lblcountry keep their designer text.
         lbltimeofday.Text = My.Computer.Clock.LocalTime
-        'OPTIONS TO CHANGE TIME OF COUNTRY IN RELATION TO LOCAL TIME
+        'OPTIONS TO CHANGE TIME OF COUNTRY IN RELATION TO GMT
         If lbllocation.Text = "GMT" Then
             lblcity.Text = "GMT"
             lblcountry.Text = "United Kingdom"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(0)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(0)
         End If
         If lbllocation.Text = "LONDON, United Kingdom" Then
             lblcity.Text = "LONDON"
             lblcountry.Text = "United Kingdom"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(0)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(0)
         End If
         If lbllocation.Text = "NEW YORK, United States" Then
             lblcity.Text = "NEW YORK"
             lblcountry.Text = "United States"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(-5)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(-5)
         End If
         If lbllocation.Text = "KYOTO, Japan" Then
             lblcity.Text = "KYOTO"
             lblcountry.Text = "Japan"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(9)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(9)
         End If
         If lbllocation.Text = "MOSCOW, Russia" Then
             lblcity.Text = "MOSCOW"
             lblcountry.Text = "Russia"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(4)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(4)
         End If
         If lbllocation.Text = "SYDNEY, Australia" Then
             lblcity.Text = "SYDNEY"
             lblcountry.Text = "Australia"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(10)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(10)
         End If
         If lbllocation.Text = "VIENNA, Austria" Then
             lblcity.Text = "VIENNA"
             lblcountry.Text = "Austria"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "BRUSSELS, Belgium" Then
             lblcity.Text = "BRUSSELS"
             lblcountry.Text = "Belgium"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "BRASILIA, Brazil" Then
             lblcity.Text = "BRASILIA"
             lblcountry.Text = "Brazil"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(-3)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(-3)
         End If
         If lbllocation.Text = "BEIJING, China" Then
             lblcity.Text = "BEIJING"
             lblcountry.Text = "China"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(8)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(8)
         End If
         If lbllocation.Text = "COPENHAGEN, Denmark" Then
             lblcity.Text = "COPENHAGEN"
             lblcountry.Text = "Denmark"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "CAIRO, Egypt" Then
             lblcity.Text = "CAIRO"
             lblcountry.Text = "Egypt"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(2)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(2)
         End If
         If lbllocation.Text = "PARIS, France" Then
             lblcity.Text = "PARIS"
             lblcountry.Text = "France"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "BERLIN, Germany" Then
             lblcity.Text = "BERLIN"
             lblcountry.Text = "Germany"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "ATHENS, Greece" Then
             lblcity.Text = "ATHENS"
             lblcountry.Text = "Greece"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(2)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(2)
         End If
         If lbllocation.Text = "HONG KONG, Hong Kong" Then
             lblcity.Text = "HONG KONG"
             lblcountry.Text = "Hong Kong"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(8)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(8)
         End If
         If lbllocation.Text = "BAGHDAD, Iraq" Then
             lblcity.Text = "BAGHDAD"
             lblcountry.Text = "Iraq"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(3)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(3)
         End If
         If lbllocation.Text = "MILAN, Italy" Then
             lblcity.Text = "MILAN"
             lblcountry.Text = "Italy"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "OSLO, Norway" Then
             lblcity.Text = "OSLO"
             lblcountry.Text = "Norway"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
         If lbllocation.Text = "LISBON, Portugal" Then
             lblcity.Text = "LISBON"
             lblcountry.Text = "Portugal"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(0)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(0)
         End If
         If lbllocation.Text = "CAPE TOWN, South Africa" Then
             lblcity.Text = "CAPE TOWN"
             lblcountry.Text = "South Africa"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(2)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(2)
         End If
         If lbllocation.Text = "MADRID, Spain" Then
             lblcity.Text = "MADRID"
             lblcountry.Text = "Spain"
-            lbltimeofday.Text = (My.Computer.Clock.LocalTime).AddHours(1)
+            lbltimeofday.Text = (My.Computer.Clock.GmtTime).AddHours(1)
         End If
     End Sub
 

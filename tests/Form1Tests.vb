@@ -25,25 +25,35 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub PickingALocationShowsItsCityCountryAndShiftedTime()
-        Using form = ShownForm1()
-            Raise(form.Timertime, "OnTick")
-            Assert.Equal("", form.lbllocation.Text)
-            Assert.Equal("GMT", form.lblcity.Text)
-            Assert.Equal("United Kingdom", form.lblcountry.Text)
+        ' A user away from GMT: each location's hours count from GMT, not from local time.
+        Dim zone = Environment.GetEnvironmentVariable("TZ")
+        Environment.SetEnvironmentVariable("TZ", "Asia/Tokyo")
+        TimeZoneInfo.ClearCachedData()
+        Try
+            Using form = ShownForm1()
+                Raise(form.Timertime, "OnTick")
+                Assert.Equal("", form.lbllocation.Text)
+                Assert.InRange(Date.Parse(form.lbltimeofday.Text), Now.AddSeconds(-2), Now)
+                Assert.Equal("GMT", form.lblcity.Text)
+                Assert.Equal("United Kingdom", form.lblcountry.Text)
 
-            Raise(form.PictureBox3, "OnClick")
-            Assert.True(form.cmbLocations.DroppedDown)
-            form.cmbLocations.SelectedItem = "NEW YORK, United States"
-            Assert.Equal("NEW YORK, United States", form.lbllocation.Text)
-            Assert.Equal("NEW YORK", form.lblcity.Text)
-            Assert.Equal("United States", form.lblcountry.Text)
-            Assert.InRange(Date.Parse(form.lbltimeofday.Text), Now.AddHours(-5).AddSeconds(-2), Now.AddHours(-5))
+                Raise(form.PictureBox3, "OnClick")
+                Assert.True(form.cmbLocations.DroppedDown)
+                form.cmbLocations.SelectedItem = "NEW YORK, United States"
+                Assert.Equal("NEW YORK, United States", form.lbllocation.Text)
+                Assert.Equal("NEW YORK", form.lblcity.Text)
+                Assert.Equal("United States", form.lblcountry.Text)
+                Assert.InRange(Date.Parse(form.lbltimeofday.Text), Date.UtcNow.AddHours(-5).AddSeconds(-2), Date.UtcNow.AddHours(-5))
 
-            form.cmbLocations.SelectedItem = "KYOTO, Japan"
-            Assert.Equal("KYOTO", form.lblcity.Text)
-            Assert.Equal("Japan", form.lblcountry.Text)
-            Assert.InRange(Date.Parse(form.lbltimeofday.Text), Now.AddHours(9).AddSeconds(-2), Now.AddHours(9))
-        End Using
+                form.cmbLocations.SelectedItem = "KYOTO, Japan"
+                Assert.Equal("KYOTO", form.lblcity.Text)
+                Assert.Equal("Japan", form.lblcountry.Text)
+                Assert.InRange(Date.Parse(form.lbltimeofday.Text), Date.UtcNow.AddHours(9).AddSeconds(-2), Date.UtcNow.AddHours(9))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+        End Try
     End Sub
 
     <Fact>
