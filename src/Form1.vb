@@ -72,7 +72,7 @@ Public Class Form1
     Private Sub piciconback1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles piciconback2.Click, piciconback1.Click
         ' A left click shows the menu here. A right click already shows it through each icon's
         ' ContextMenuStrip.
-        conicon.Show()
+        conicon.Show(MousePosition)
 
     End Sub
 
